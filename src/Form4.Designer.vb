@@ -22,6 +22,7 @@ Partial Class Form4
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form4))
         Me.Cover = New System.Windows.Forms.Button
         Me.Introduction = New System.Windows.Forms.Button
@@ -57,6 +58,7 @@ Partial Class Form4
         Me.C14 = New System.Windows.Forms.Button
         Me.Label14 = New System.Windows.Forms.Label
         Me.Full = New System.Windows.Forms.Button
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'Cover
@@ -68,6 +70,7 @@ Partial Class Form4
         Me.Cover.TabIndex = 0
         Me.Cover.Text = "Cover"
         Me.Cover.UseVisualStyleBackColor = True
+        Me.Cover.Visible = False
         '
         'Introduction
         '
@@ -78,6 +81,7 @@ Partial Class Form4
         Me.Introduction.TabIndex = 1
         Me.Introduction.Text = "Introduction"
         Me.Introduction.UseVisualStyleBackColor = True
+        Me.Introduction.Visible = False
         '
         'Index
         '
@@ -88,6 +92,7 @@ Partial Class Form4
         Me.Index.TabIndex = 2
         Me.Index.Text = "Index"
         Me.Index.UseVisualStyleBackColor = True
+        Me.Index.Visible = False
         '
         'C1
         '
@@ -358,6 +363,7 @@ Partial Class Form4
         Me.Button1.TabIndex = 29
         Me.Button1.Text = "Exit"
         Me.Button1.UseVisualStyleBackColor = True
+        Me.Button1.Visible = False
         '
         'WebBrowser1
         '
@@ -401,6 +407,11 @@ Partial Class Form4
         Me.Full.TabIndex = 35
         Me.Full.Text = "Full Book الكتاب كاملاً"
         Me.Full.UseVisualStyleBackColor = True
+        '
+        'Timer1
+        '
+        Me.Timer1.Enabled = True
+        Me.Timer1.Interval = 10
         '
         'Form4
         '
@@ -488,4 +499,5 @@ Partial Class Form4
     Friend WithEvents C14 As System.Windows.Forms.Button
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Full As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class

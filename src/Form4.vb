@@ -80,7 +80,7 @@ Z:
     ''' Each tick moves the buttons 10 pixels left. Each later chapter starts 10 pixels further
     ''' right, so they arrive in turn: C1 stops at 170 when X is 420, and C13 when X is 540.
     ''' </summary>
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         X = X + 10
         If C1.Location.X > 170 Then C1.Location = New Point(590 - X, C1.Location.Y)
         If C2.Location.X > 170 Then C2.Location = New Point(600 - X, C2.Location.Y)

@@ -30,14 +30,24 @@ Public Class Form4Tests
         If executable Then Process.Start("chmod", "+x '" & path & "'").WaitForExit()
     End Sub
 
+    ' Lets the window run, as a user waits, until the condition holds or 20 seconds have passed.
+    Friend Shared Sub WaitUntil(condition As Func(Of Boolean))
+        Dim until = Date.Now.AddSeconds(20)
+        Do Until condition() OrElse Date.Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop
+    End Sub
+
+    ' The menu's animation ends when the Exit button appears.
+    Friend Shared Sub WaitForMenu(menu As Form)
+        WaitUntil(Function() menu.Controls("Button1").Visible)
+    End Sub
+
     ' The starts recorded so far, waiting until there are as many as expected.
     Private Function Started(expected As Integer) As String()
-        Dim until = Date.Now.AddSeconds(10)
-        Do
-            Dim lines = IO.File.ReadAllLines(Log)
-            If lines.Length >= expected OrElse Date.Now > until Then Return lines
-            Threading.Thread.Sleep(50)
-        Loop
+        WaitUntil(Function() IO.File.ReadAllLines(Log).Length >= expected)
+        Return IO.File.ReadAllLines(Log)
     End Function
 
     ' Clicks a button of the menu, closing each window that the click opens meanwhile; returns their titles.
@@ -70,6 +80,17 @@ Public Class Form4Tests
     End Sub
 
     <Fact>
+    Public Sub ChaptersSlideInThenTheFourButtonsAppear()
+        Dim fourButtons = {"Cover", "Introduction", "Index", "Button1"}
+        WaitUntil(Function() Menu.Controls("C1").Left = 170)
+        Assert.True(Menu.Controls("C13").Left > 170)
+        Assert.DoesNotContain(fourButtons, Function(name) Menu.Controls(name).Visible)
+        WaitForMenu(Menu)
+        Assert.All(Enumerable.Range(1, 13), Sub(n) Assert.Equal(170, Menu.Controls("C" & n).Left))
+        Assert.All(fourButtons, Sub(name) Assert.True(Menu.Controls(name).Visible))
+    End Sub
+
+    <Fact>
     Public Sub ChapterButtonStartsItsOwnFileAndAnAbsentOneNothing()
         Assert.Empty(ClickPastDialogs("C4"))
         Place("C3.pdf")
@@ -79,6 +100,7 @@ Public Class Form4Tests
 
     <Fact>
     Public Sub FullCoverIntroductionAndIndexStartTheirFiles()
+        WaitForMenu(Menu)
         For Each book In {"Full", "Cover", "Introduction", "Index"}
             Place(book & ".pdf")
             Click(Menu, book)
