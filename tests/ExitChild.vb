@@ -1,5 +1,5 @@
-' Run by ExitEndsTheProgram in a child process: opens the menu, waits for its animation and clicks Exit. Only End leaves
-' with code 0.
+' Run by ExitEndsTheProgram in a child process: opens the menu, waits for its animation and clicks
+' Exit. Only End leaves with code 0.
 Module ExitChild
     Sub Main()
         Dim menu = Form4Tests.OpenMenu()

@@ -66,12 +66,6 @@ Public Class Form4Tests
     End Function
 
     <Fact>
-    Public Sub FailedStartShowsTheProgramsMessage()
-        Place("C5.pdf", executable:=False)
-        Assert.Equal({"ExpressEnglish"}, ClickPastDialogs("C5"))
-    End Sub
-
-    <Fact>
     Public Sub StartOpensTheMenuWithItsArt()
         Assert.IsType(Of Form4)(Menu)
         Assert.Equal("Express English", Menu.Text)
@@ -96,6 +90,12 @@ Public Class Form4Tests
         Place("C3.pdf")
         Click(Menu, "C3")
         Assert.Equal({"C3.pdf"}, Started(1))
+    End Sub
+
+    <Fact>
+    Public Sub FailedStartShowsTheProgramsMessage()
+        Place("C5.pdf", executable:=False)
+        Assert.Equal({"ExpressEnglish"}, ClickPastDialogs("C5"))
     End Sub
 
     <Fact>
