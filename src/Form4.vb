@@ -19,16 +19,25 @@ Z:
         LoadChapter(1)
     End Sub
     Private Sub Cover_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cover.Click
+        On Error GoTo Z
         If Dir(Application.StartupPath & "\Chapters\Cover.pdf", FileAttribute.Normal) = "" Then Exit Sub
         System.Diagnostics.Process.Start(Application.StartupPath & "\Chapters\Cover.pdf")
+Z:
+        If Err.Number <> 0 Then MsgBox("You do not have a PDF viewer installed on your computer, so we recommend that you install Adobe Reader.", MsgBoxStyle.ApplicationModal Or MsgBoxStyle.Critical)
     End Sub
     Private Sub Introduction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Introduction.Click
+        On Error GoTo Z
         If Dir(Application.StartupPath & "\Chapters\Introduction.pdf", FileAttribute.Normal) = "" Then Exit Sub
         System.Diagnostics.Process.Start(Application.StartupPath & "\Chapters\Introduction.pdf")
+Z:
+        If Err.Number <> 0 Then MsgBox("You do not have a PDF viewer installed on your computer, so we recommend that you install Adobe Reader.", MsgBoxStyle.ApplicationModal Or MsgBoxStyle.Critical)
     End Sub
     Private Sub Index_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Index.Click
+        On Error GoTo Z
         If Dir(Application.StartupPath & "\Chapters\Index.pdf", FileAttribute.Normal) = "" Then Exit Sub
         System.Diagnostics.Process.Start(Application.StartupPath & "\Chapters\Index.pdf")
+Z:
+        If Err.Number <> 0 Then MsgBox("You do not have a PDF viewer installed on your computer, so we recommend that you install Adobe Reader.", MsgBoxStyle.ApplicationModal Or MsgBoxStyle.Critical)
     End Sub
     Private Sub C2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C2.Click
         LoadChapter(2)

@@ -96,6 +96,11 @@ Public Class Form4Tests
     Public Sub FailedStartShowsTheProgramsMessage()
         Place("C5.pdf", executable:=False)
         Assert.Equal({"ExpressEnglish"}, ClickPastDialogs("C5"))
+        WaitForMenu(Menu)
+        For Each book In {"Cover", "Introduction", "Index"}
+            Place(book & ".pdf", executable:=False)
+            Assert.Equal({"ExpressEnglish"}, ClickPastDialogs(book))
+        Next
     End Sub
 
     <Fact>
